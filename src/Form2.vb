@@ -54,7 +54,7 @@ Friend Class Form2
 		On Error Resume Next
 		' Re-initialises only when NodDtDimMax differs from the size JoSuH already has. Errors in
 		' this setup are ignored.
-		If UBound(JoSuH, 2) = NodDtDimMax Then Exit Sub
+		If JoSuH IsNot Nothing AndAlso UBound(JoSuH, 2) = NodDtDimMax Then Exit Sub
 		ReDim JoSuH(LdMax + 1, NodDtDimMax)
 		' A scroll bar reaches only Maximum - LargeChange + 1, so XcMax becomes the last reachable
 		' step. The playback end checks use the same expression.
@@ -80,7 +80,6 @@ Friend Class Form2
 	'
 	Private Sub Form2_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		'
-		ReDim JoSuH(LdMax + 1, NodDtDimMax)
 		'スクリーン設定関連の初期値
 		KinBai = Single.Parse(Text1(0).Text)
 		KinSke = Single.Parse(Text1(1).Text)
@@ -367,13 +366,15 @@ Friend Class Form2
 	End Sub
 	'
 	Public Sub ImgCopy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ImgCopy.Click
+		My.Computer.Clipboard.Clear()
+		My.Computer.Clipboard.SetImage(Picture1.Image)
 	End Sub
 	'
 	Private Sub Picture1_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Picture1.MouseDown
 		Dim Button As Short = eventArgs.Button \ &H100000
 		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		Dim X As Single = VB6.FromPixelsUserX(eventArgs.X, 0, 477, 481)
-		Dim Y As Single = VB6.FromPixelsUserY(eventArgs.Y, 0, 343, 347)
+		Dim X As Single = eventArgs.X
+		Dim Y As Single = eventArgs.Y
 		Dim Zpm As Single
 		Dim Min, MinLd As Integer
 		MosXY(0) = X
@@ -450,17 +451,17 @@ Friend Class Form2
 	Private Sub Picture1_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Picture1.MouseMove
 		Dim Button As Short = eventArgs.Button \ &H100000
 		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		Dim X As Single = VB6.FromPixelsUserX(eventArgs.X, 0, 477, 481)
-		Dim Y As Single = VB6.FromPixelsUserY(eventArgs.Y, 0, 343, 347)
+		Dim X As Single = eventArgs.X
+		Dim Y As Single = eventArgs.Y
 		If Button = 1 Then
 			' Left drag moves the view scroll bars by the travel since the press, keeping each
 			' within ±50.
-			If HScroll2.Value + (MosXY(0) - X) <= 50 And HScroll2.Value + (MosXY(0) - X) >= -50 Then
-				HScroll2.Value = (HScroll2.Value + (MosXY(0) - X))
+			If Rxy(0) + (MosXY(0) - X) <= 50 And Rxy(0) + (MosXY(0) - X) >= -50 Then
+				HScroll2.Value = (Rxy(0) + (MosXY(0) - X))
 				HScroll2_Change(HScroll2.Value)
 			End If
-			If VScroll1.Value + (MosXY(1) - Y) <= 50 And VScroll1.Value + (MosXY(1) - Y) >= -50 Then
-				VScroll1.Value = (VScroll1.Value + (MosXY(1) - Y))
+			If Rxy(1) + (MosXY(1) - Y) <= 50 And Rxy(1) + (MosXY(1) - Y) >= -50 Then
+				VScroll1.Value = (Rxy(1) + (MosXY(1) - Y))
 				VScroll1_Change(VScroll1.Value)
 			End If
 		ElseIf Button = 2 
@@ -501,10 +502,9 @@ Friend Class Form2
 	End Sub
 	Private Sub Text2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text2.TextChanged
 		Static Tx1 As Short
-		' The first change only records Text4 and re-sizes JoSuH. Later changes redraw.
+		' The first change only records Text4. Later changes redraw.
 		If Tx1 = 0 Then
 			Tx1 = Short.Parse(Text4.Text)
-			ReDim JoSuH(LdMax + 1, NodDtDimMax)
 		Else
 			HiDrow()
 		End If

@@ -52,7 +52,7 @@ Friend Class Form2R
         ' Activated fires every time the form regains focus. Setup is skipped once JoSuH already
         ' has NodDtDimMax as its second bound. Because of On Error Resume Next, an error in this
         ' test falls through to the setup below.
-        If UBound(JoSuH, 2) = NodDtDimMax Then Exit Sub
+        If JoSuH IsNot Nothing AndAlso UBound(JoSuH, 2) = NodDtDimMax Then Exit Sub
 
         ReDim JoSuH(LdMax + 1, NodDtDimMax)
         ' A WinForms scrollbar's highest reachable Value is Maximum - LargeChange + 1, so this
@@ -87,7 +87,6 @@ Friend Class Form2R
         ' ロード時に実行する内容を記述
 
         Bai = 1
-        ReDim JoSuH(LdMax + 1, NodDtDimMax)
         KinBai = Val(Text1(0).Text)
         KinSke = Val(Text1(1).Text)
         SPoint = Val(Text1(2).Text)
@@ -160,9 +159,6 @@ Friend Class Form2R
         If STB = False Then
             HiDrow()
         End If
-        ' While STB stays True, the STB-guarded calls here and in the text and slider handlers do
-        ' not recompute or redraw.
-        STB = True
         sw2.Stop()
         Console.WriteLine("描画時間:{0}", sw2.Elapsed)
 
