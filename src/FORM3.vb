@@ -293,8 +293,8 @@ Err_Renamed:
         K = InStr(Form1.Label1.Text, ".")
     End Sub
     Private Sub Text2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text2.TextChanged
-        If Val(Text2.Text) > ScDtDimMax * Val(Form1.Text1.Text) Then
-            Text2.Text = ScDtDimMax * Val(Form1.Text1.Text)
+        If Val(Text2.Text) > (ScDtDimMax - 1) * Val(Form1.Text1.Text) Then
+            Text2.Text = (ScDtDimMax - 1) * Val(Form1.Text1.Text)
         End If
     End Sub
 

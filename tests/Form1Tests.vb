@@ -46,14 +46,11 @@ Public Class Form1Tests
                    ' The last array is cut off whole: FileGet reads a missing array as zeros without a word.
                    Dim Whole = IO.File.ReadAllBytes(FileName)
                    IO.File.WriteAllBytes(FileName, Whole.Take(Whole.Length - 2 * 9).ToArray())
-                   Dim Messages = CloseMessageBoxes()
-                   Form1.HisLoad(FileName)
-                   Assert.Equal(1, Messages.Count)
+                   Assert.Equal(1, CloseDialogs(Sub() Form1.HisLoad(FileName)).Count)
                    Assert.False(Form1.Command2.Enabled Or Form1.Command3.Enabled Or Form1.Command4.Enabled)
                    ' The file can be read again once it is whole.
                    IO.File.WriteAllBytes(FileName, Whole)
-                   Form1.HisLoad(FileName)
-                   Assert.Equal(1, Messages.Count)
+                   Assert.Equal(0, CloseDialogs(Sub() Form1.HisLoad(FileName)).Count)
                    Assert.True(Form1.Command2.Enabled)
                End Sub)
     End Sub
@@ -89,17 +86,19 @@ Public Class Form1Tests
     End Sub
 
     ''' <summary>
-    ''' Closes each message box that comes up from now on and counts it.
+    ''' Runs During, closing each dialog or message box that comes up meanwhile; gives their captions.
     ''' </summary>
-    Friend Shared Function CloseMessageBoxes() As List(Of String)
+    Friend Shared Function CloseDialogs(ByVal During As Action) As List(Of String)
         Dim Messages As New List(Of String)
         Dim Closer As New Timer With {.Interval = 50, .Enabled = True}
         AddHandler Closer.Tick, Sub()
-                                    For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Assembly IsNot GetType(evleRia.Form1).Assembly).ToList()
-                                        Messages.Add(Box.Text)
-                                        Box.Close()
+                                    For Each Dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Assembly IsNot GetType(evleRia.Form1).Assembly).ToList()
+                                        Messages.Add(Dialog.Text)
+                                        Dialog.Close()
                                     Next
                                 End Sub
+        During()
+        Closer.Dispose()
         Return Messages
     End Function
 End Class
