@@ -56,6 +56,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub CancellingTheOpenDialogKeepsTheLoadedFile()
+        Ui.Run(Sub()
+                   Dim Form1 = evleRia.My.MyProject.Forms.Form1
+                   Dim FileName = New HisFile(2, 6, 9).Load()
+                   Assert.Equal({"HISファイル指定"}, CloseDialogs(Sub() Form1.Command1.PerformClick()))
+                   Assert.Equal({FileName, "1", "5"}, {PasName, CStr(LdMax), CStr(NodDtDimMax)})
+                   Assert.True(Form1.Command2.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EachButtonOpensItsScreenOnTheLoadedData()
         Ui.Run(Sub()
                    Dim Forms = evleRia.My.MyProject.Forms

@@ -16,8 +16,7 @@ Public Class Form2Tests
         Dim Forms = evleRia.My.MyProject.Forms
         Call New HisFile(3, 8, 13).Load()
         If View = "Form2" Then Forms.Form1.Command2.PerformClick() Else Forms.Form1.Command3.PerformClick()
-        Application.DoEvents()
-        Return If(View = "Form2", CObj(Forms.Form2), Forms.Form2R)
+        Return Activate(If(View = "Form2", CObj(Forms.Form2), Forms.Form2R))
     End Function
 
     ''' <summary>
@@ -189,13 +188,26 @@ Public Class Form2Tests
                    His.Load()
                    View = If(Name = "Form2", CObj(Forms.Form2), Forms.Form2R)
                    View.Show()
-                   Application.DoEvents()
+                   Activate(View)
                    Assert.Equal(30, View.HScroll1.Maximum - View.HScroll1.LargeChange + 1)
                    Assert.Equal("ﾉｰﾄﾞNo.77", View.Label12.Text)
                    View.Close()
                    Assert.True(Forms.Form1.Visible)
                End Sub)
     End Sub
+    <Fact>
+    Public Sub TheRealViewDrawsTheBeamsAsWideAsTextBox1SaysFromTheNextFrame()
+        Ui.Run(Sub()
+                   Dim View = Open("Form2R")
+                   Dim Beams = Count(View.Picture1, Green)
+                   View.TextBox1.Text = "6"
+                   Scroll(View.HScroll1, 0)
+                   Assert.True(Count(View.Picture1, Green) > Beams * 2)
+                   View.TextBox1.Text = "0"
+                   Assert.Equal("1", View.TextBox1.Text)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub TheNormalViewsDepthScaleRunsFromOneOverTheRatioToOne()
         Ui.Run(Sub()

@@ -20,6 +20,16 @@ Friend Module Views
         Fire(Bar, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, Value))
     End Sub
 
+    ''' <summary>
+    ''' Activates the form, as the window system does when the form gets the focus (under Xvfb
+    ''' with no window manager it never does).
+    ''' </summary>
+    Public Function Activate(ByVal Form As Form) As Form
+        Application.DoEvents()
+        Fire(Form, "OnActivated", EventArgs.Empty)
+        Return Form
+    End Function
+
     Public Function Field(ByVal Form As Object, ByVal Name As String) As Object
         Dim Member = Form.GetType().GetProperty(Name, Inside)
         If Member IsNot Nothing Then Return Member.GetValue(Form)
