@@ -226,6 +226,7 @@ Friend Class Form2
 			ProgressBar1.Value = ThyDt(HScroll1.Value, 0)
 		End If
 
+		p.Width = Text4.Text
 		For Ld = 0 To LdMax
 			ReDim pts(ElMaxNo(1, Ld))
 			For nd = 0 To ElMaxNo(1, Ld)
@@ -248,7 +249,7 @@ Friend Class Form2
 			End If
 			For Ld = 0 To LdMax
 				MkCnt = 1
-				For nd = SPoint To ElMaxNo(1, 0) - 1 Step SPoint
+				For nd = SPoint To ElMaxNo(1, Ld) - 1 Step SPoint
 					MkCnt = (MkCnt + 1) Mod 7
 					If i > 0 Then
 						' Marker half-length is 2 / (6 - Slider2) / Bai. Slider2 runs 0 to 5, so
@@ -557,6 +558,7 @@ Friend Class Form2
 			End If
 		Else
 			HScroll1.Value = HScroll1.Value + StepN
+			HScroll1_Change(HScroll1.Value)
 		End If
 	End Sub
 	Private Sub Timer2_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer2.Tick
@@ -566,12 +568,12 @@ Friend Class Form2
 		If Scl < 3 And PstP <= 50 Then
 			PstP = PstP + 2 / Bai
 			Sc_t = PST + PstP
-		ElseIf Scl > 5 And PstP >= (PSH - Picture1.ClientRectangle.Height - 50) Then 
+		ElseIf Scl > 5 And PstP >= (PSH - Sc_H - 50) Then 
 			PstP = PstP - 2 / Bai
 			Sc_t = PST + PstP
 		End If
 		
-		If Scl Mod 3 = 0 And PSL + PslP <= PSL + (PSW - Picture1.ClientRectangle.Width) + 50 Then
+		If Scl Mod 3 = 0 And PSL + PslP <= PSL + (PSW - Sc_W) + 50 Then
 			PslP = PslP + 2 / Bai
 			Sc_L = PSL + PslP
 		ElseIf Scl Mod 3 = 2 And Sc_L >= PSL - 50 Then 

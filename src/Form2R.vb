@@ -511,11 +511,11 @@ Saisyo:
         If Scl < 3 And PstP <= 50 Then
             PstP = PstP + 2 / Bai
             Sc_t = PST + PstP
-        ElseIf Scl > 5 And PstP >= PSH - Picture1.ClientRectangle.Height - 50 Then
+        ElseIf Scl > 5 And PstP >= PSH - Sc_H - 50 Then
             PstP = PstP - 2 / Bai
             Sc_t = PST + PstP
         End If
-        If Scl Mod 3 = 0 And PSL + PslP <= PSL + (PSW - Picture1.ClientRectangle.Width) + 50 Then
+        If Scl Mod 3 = 0 And PSL + PslP <= PSL + (PSW - Sc_W) + 50 Then
             PslP = PslP + 2 / Bai
             Sc_L = PSL + PslP
         ElseIf Scl Mod 3 = 2 And Sc_L >= PSL - 50 Then
@@ -671,6 +671,7 @@ Saisyo:
 
         Dim nP(0) As Point
 
+        black.Width = Text4.Text
         For j = 0 To LdMax
             ReDim nP(ElMaxNo(1, j))
             For i = 0 To ElMaxNo(1, j)

@@ -9,12 +9,13 @@ Public Class Form2Tests
     Private Shared ReadOnly Blue As Drawing.Color = Drawing.Color.Blue
 
     ''' <summary>
-    ''' Loads a HIS file of three lines of eight nodes over 13 steps of 0.1 s and opens a view on it
-    ''' from Form1.
+    ''' Loads a HIS file (by default three lines of eight nodes over 13 steps of 0.1 s) and opens a
+    ''' view on it from Form1.
     ''' </summary>
-    Private Shared Function Open(ByVal View As String) As Object
+    Private Shared Function Open(ByVal View As String, Optional ByVal His As HisFile = Nothing) As Object
         Dim Forms = evleRia.My.MyProject.Forms
-        Call New HisFile(3, 8, 13).Load()
+        If His Is Nothing Then His = New HisFile(3, 8, 13)
+        His.Load()
         If View = "Form2" Then Forms.Form1.Command2.PerformClick() Else Forms.Form1.Command3.PerformClick()
         Return Activate(If(View = "Form2", CObj(Forms.Form2), Forms.Form2R))
     End Function
@@ -36,6 +37,10 @@ Public Class Form2Tests
                    Dim View = Open(Name)
                    Dim Lines = Count(View.Picture1, Black), Beams = Count(View.Picture1, Green), Markers = Count(View.Picture1, Blue)
                    Assert.True(Lines > 100 And Beams > 10 And Markers > 0)
+                   ' 線の太さ (Text4) widens the lines.
+                   View.Text4.Text = "3"
+                   Assert.True(Count(View.Picture1, Black) > Lines * 2)
+                   View.Text4.Text = "1"
                    ' A larger marker (Slider2), then no markers at a magnification of 0 (Text2).
                    Field(View, "Slider2").Value = 5
                    Fire(Field(View, "Slider2"), "OnScroll", EventArgs.Empty)
@@ -110,8 +115,11 @@ Public Class Form2Tests
                    View.Text6.Text = "100"
                    Fire(View.Image0, "OnClick", EventArgs.Empty)
                    Assert.True(View.Timer1.Enabled And View.Image2.Visible)
+                   Dim Picture = View.Picture1.Image
                    Fire(View.Timer1, "OnTick", EventArgs.Empty)
                    Assert.Equal(3, View.HScroll1.Value)
+                   Assert.Equal({"0.30", ThyDt(3, 0) & "kg"}, {View.Label2.Text, View.Label5.Text})
+                   Assert.NotSame(Picture, View.Picture1.Image)
                    Fire(View.Image2, "OnClick", EventArgs.Empty)
                    Assert.False(View.Timer1.Enabled)
                    Assert.True(View.Image0.Visible)
@@ -157,6 +165,13 @@ Public Class Form2Tests
                    Press(View.Image1(1), MouseButtons.Left, Drawing.Point.Empty, "OnMouseUp")
                    Assert.False(View.Timer2.Enabled)
                    Assert.Equal(Top + 2, Field(View, "Sc_t"))
+                   ' Held, the bottom right arrow moves the view till it is 50 units right and down.
+                   Press(View.Image1(6), MouseButtons.Left, Drawing.Point.Empty)
+                   For Tick = 1 To 60
+                       Fire(View.Timer2, "OnTick", EventArgs.Empty)
+                   Next
+                   Press(View.Image1(6), MouseButtons.Left, Drawing.Point.Empty, "OnMouseUp")
+                   Assert.Equal({Left + 52, Top - 52}, {Field(View, "Sc_L"), Field(View, "Sc_t")})
                    Dim From = Spot(View, 1, 3)
                    Press(View.Picture1, MouseButtons.Right, New Drawing.Point(100, 100))
                    Press(View.Picture1, MouseButtons.Right, New Drawing.Point(140, 100), "OnMouseMove")
@@ -223,6 +238,22 @@ Public Class Form2Tests
                    View.Text1(0).Text = "0"
                    Assert.Equal("2", View.Text1(0).Text)
                    Assert.Equal(1 / 2, Scale(1, 7), 4)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheNormalViewsTwistMarkersStayOnALineShorterThanTheFirst()
+        Ui.Run(Sub()
+                   Dim His As New HisFile(3, 8, 13)
+                   His.ElMaxNo(1, 1) = 3
+                   Dim View = Open("Form2", His)
+                   Dim Origin As New Drawing.Point(CInt(-Field(View, "Sc_L") * TwPPx), CInt(-Field(View, "Sc_t") * TwPPy))
+                   Dim Image = CType(View.Picture1.Image, Drawing.Bitmap)
+                   For x = Origin.X - 2 To Origin.X + 2
+                       For y = Origin.Y - 2 To Origin.Y + 2
+                           Assert.NotEqual(Blue.ToArgb(), Image.GetPixel(x, y).ToArgb())
+                       Next
+                   Next
                End Sub)
     End Sub
 
