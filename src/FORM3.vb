@@ -193,12 +193,12 @@ Friend Class Form3
 				NodOut(T, G) = 1
 			Next G
 		Next T
-		Call VScroll1_Change(0)
+		Call VScroll1_Change(VScroll1.Value)
         If BeamDataCnt > 0 Then
             For T = 0 To BeamDataCnt - 1
                 BeamOut(T) = 1
             Next T
-            Call VScroll2_Change(0)
+            Call VScroll2_Change(VScroll2.Value)
         End If
     End Sub	
 	

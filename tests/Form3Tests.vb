@@ -69,9 +69,13 @@ Public Class Form3Tests
         Ui.Run(Sub()
                    Dim His As HisFile = Nothing
                    Dim Form3 = Open(His)
+                   ' Scrolled to the list's end, 全選択 keeps the rows on the nodes the scroll bar stands on.
+                   Scroll(Form3.VScroll1, 6)
                    Form3.Command3.PerformClick()
+                   Assert.Equal(CStr(His.NodNo(0, 6)), Form3.Check2(0).Text)
                    Assert.Equal(CheckState.Checked, Form3.Check6(9).CheckState)
                    Assert.Equal(CheckState.Checked, Form3.Check7(0).CheckState)
+                   Form3.Check2(0).CheckState = CheckState.Unchecked
                    Form3.Check1.CheckState = CheckState.Checked
                    Form3.Check8.CheckState = CheckState.Checked
                    Form3.Text2.Text = "0.1"
@@ -79,9 +83,10 @@ Public Class Form3Tests
                    Form3.Command1.PerformClick()
                    Dim Axes = {"X軸", "Y軸", "Z軸", "θ"}
                    For Axis = 0 To 3
-                       Dim Expected As New List(Of String) From {"時間(s)," & String.Join(",", Enumerable.Range(0, 16).Select(Function(G) His.NodNo(0, G) & If(Axis = 3, "θ(ﾟ)", Axes(Axis))))}
+                       Dim Nodes = Enumerable.Range(0, 16).Where(Function(G) Axis > 0 Or G <> 6).ToList()
+                       Dim Expected As New List(Of String) From {"時間(s)," & String.Join(",", Nodes.Select(Function(G) His.NodNo(0, G) & If(Axis = 3, "θ(ﾟ)", Axes(Axis))))}
                        For T = 0 To 1
-                           Expected.Add(CStr(T * 0.1) & "," & String.Join(",", Enumerable.Range(0, 16).Select(Function(G) Value(His, G, Axis, T, 0))))
+                           Expected.Add(CStr(T * 0.1) & "," & String.Join(",", Nodes.Select(Function(G) Value(His, G, Axis, T, 0))))
                        Next
                        Assert.Equal(Expected, Lines(Stem & Axes(Axis) & ".csv"))
                    Next
