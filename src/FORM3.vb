@@ -107,9 +107,9 @@ Friend Class Form3
             Next T
             FileClose(2)
         Else
-            ' Split file names use the text before the first "." in Text4. Example: run.csv gives
+            ' Split file names use Text4 without its extension. Example: run.csv gives
             ' runX軸.csv.
-            T = InStr(Text4.Text, ".")
+            T = Len(Text4.Text) - Len(System.IO.Path.GetExtension(Text4.Text)) + 1
             FNAME(0) = Mid(Text4.Text, 1, T - 1) & "X軸.csv"
             AXNAME(0) = "X軸"
             FNAME(1) = Mid(Text4.Text, 1, T - 1) & "Y軸.csv"
@@ -255,6 +255,9 @@ Err_Renamed:
             If NdMax < 9 Then
                 For T = NdMax + 1 To 9
                     Check2(T).Visible = False
+                    Check3(T).Visible = False
+                    Check4(T).Visible = False
+                    Check6(T).Visible = False
                 Next T
             End If
         End If

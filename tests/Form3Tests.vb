@@ -6,12 +6,12 @@ Imports evleRia.Module1
 Public Class Form3Tests
 
     ''' <summary>
-    ''' Loads a HIS file of three lines of five nodes (16 nodes with the beam node) over 13 steps
-    ''' of 0.1 s and opens the export on it, writing to a new temporary file.
+    ''' Loads a HIS file of three lines (or Lines) of five nodes (16 nodes with the beam node) over
+    ''' 13 steps of 0.1 s and opens the export on it, writing to a new temporary file.
     ''' </summary>
-    Private Shared Function Open(ByRef His As HisFile) As evleRia.Form3
+    Private Shared Function Open(ByRef His As HisFile, Optional ByVal Lines As Short = 3) As evleRia.Form3
         Dim Forms = evleRia.My.MyProject.Forms
-        His = New HisFile(3, 5, 13)
+        His = New HisFile(Lines, 5, 13)
         His.Load()
         Forms.Form1.Command4.PerformClick()
         Forms.Form3.Text4.Text = IO.Path.Combine(IO.Path.GetTempPath(), "evleRia" & Guid.NewGuid().ToString("N") & ".csv")
@@ -79,7 +79,11 @@ Public Class Form3Tests
                    Form3.Check1.CheckState = CheckState.Checked
                    Form3.Check8.CheckState = CheckState.Checked
                    Form3.Text2.Text = "0.1"
-                   Dim Stem = IO.Path.ChangeExtension(Form3.Text4.Text, Nothing)
+                   ' The axis files take the name without its extension, in a folder whose name may
+                   ' hold a dot.
+                   Dim Folder = IO.Directory.CreateDirectory(IO.Path.ChangeExtension(Form3.Text4.Text, ".d")).FullName
+                   Form3.Text4.Text = IO.Path.Combine(Folder, "run.csv")
+                   Dim Stem = IO.Path.Combine(Folder, "run")
                    Form3.Command1.PerformClick()
                    Dim Axes = {"X軸", "Y軸", "Z軸", "θ"}
                    For Axis = 0 To 3
@@ -93,6 +97,19 @@ Public Class Form3Tests
                    Assert.Equal({"時間(s),100張力(kg),200張力(kg),300張力(kg),Beam400-3",
                                  String.Join(",", "0", His.ThyDt(0, 0), His.ThyDt(0, 1), His.ThyDt(0, 2), His.BeamData(0, 0)),
                                  String.Join(",", "0.1", His.ThyDt(1, 0), His.ThyDt(1, 1), His.ThyDt(1, 2), His.BeamData(1, 0))}, Lines(Stem & "他.csv"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AShortListHidesTheRowsItHasNoNodeFor()
+        Ui.Run(Sub()
+                   Dim His As HisFile = Nothing
+                   ' One line of five nodes and the beam node fill rows 0 to 5.
+                   Dim Form3 = Open(His, 1)
+                   Assert.True(Form3.Check2(5).Visible And Form3.Check3(5).Visible And Form3.Check4(5).Visible And Form3.Check6(5).Visible)
+                   For Row = 6 To 9
+                       Assert.False(Form3.Check2(Row).Visible Or Form3.Check3(Row).Visible Or Form3.Check4(Row).Visible Or Form3.Check6(Row).Visible)
+                   Next
                End Sub)
     End Sub
 
