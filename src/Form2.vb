@@ -89,6 +89,9 @@ Friend Class Form2
 		HiDrow()
 	End Sub
 	Private Sub Form2_Resize(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Resize
+		' Minimized, the client area is empty and the picture has no size to scale to. Restoring
+		' resizes again.
+		If Me.WindowState = System.Windows.Forms.FormWindowState.Minimized Then Exit Sub
 		'
 		Bai = 2 ^ TrackBar1.Value
 
@@ -275,8 +278,8 @@ Friend Class Form2
 		'
 	End Sub
 	Private Sub HScroll2_Change(ByVal newScrollValue As Integer)
-		PSL = (-50 + newScrollValue)
-		PST = (PSH / -2 + VScroll1.Value * 1)
+		PSL = (-50 / Bai + newScrollValue)
+		PST = (PSH / Bai / -2 + VScroll1.Value * 1)
 		Sc_W = PSW / Bai
 		Sc_H = PSH / Bai
 		Sc_L = PSL + PslP
@@ -308,7 +311,7 @@ Friend Class Form2
 				Debug.Print(Second(Date.FromOADate(Now.ToOADate() - til.ToOADate())))
 			Else
 				' Text6 is in tens of milliseconds.
-				Timer1.Interval = Integer.Parse(Text6.Text) * 10
+				Timer1.Interval = Val(Text6.Text) * 10
 				Timer1.Enabled = True
 				DrStop = 2
 				Exit Sub
@@ -528,12 +531,12 @@ Friend Class Form2
 	Private Sub Text5_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text5.TextChanged
 		' A step below 1 is forced to 1 so playback always advances.
 		If Val(Text5.Text) < 1 Then Text5.Text = 1
-		StepN = Short.Parse(Text5.Text)
+		StepN = Val(Text5.Text)
 		HScroll1.SmallChange = StepN
 	End Sub
 	Private Sub Text6_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text6.TextChanged
 		' Adding 1 keeps Interval above 0, which Timer rejects.
-		Timer1.Interval = Integer.Parse(Text6.Text) * 10 + 1
+		Timer1.Interval = Val(Text6.Text) * 10 + 1
 		' Changing the delay during playback switches between timer-driven and looped playback.
 		If Image2.Visible And Val(Text6.Text) > 0 Then
 			DrStop = 2
@@ -589,8 +592,8 @@ Friend Class Form2
 	'
 	Private Sub VScroll1_Change(ByVal newScrollValue As Integer)
 		
-		PSL = (-50 + HScroll2.Value)
-		PST = (PSH / -2 + newScrollValue * 1)
+		PSL = (-50 / Bai + HScroll2.Value)
+		PST = (PSH / Bai / -2 + newScrollValue * 1)
 		Sc_W = PSW / Bai
 		Sc_H = PSH / Bai
 		Sc_L = PSL + PslP

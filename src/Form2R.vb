@@ -210,7 +210,7 @@ Saisyo:
             Loop
 
         Else
-            Timer1.Interval = Integer.Parse(Text6.Text) * 10
+            Timer1.Interval = Val(Text6.Text) * 10
             Timer1.Enabled = True
             DrStop = 2
             Exit Sub
@@ -469,7 +469,7 @@ Saisyo:
     End Sub
     Private Sub Text6_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text6.TextChanged
         ' The +1 keeps Interval above zero, which Timer requires, when the wait is 0.
-        Timer1.Interval = Integer.Parse(Val(Text6.Text)) * 10 + 1
+        Timer1.Interval = Val(Text6.Text) * 10 + 1
         ' While playing, a non-zero wait sets DrStop to 2, which ends the blocking loop and
         ' switches to the timer. Setting the wait back to 0 in timer mode restarts the blocking
         ' loop.

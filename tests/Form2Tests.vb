@@ -51,6 +51,11 @@ Public Class Form2Tests
                    Field(View, "TrackBar1").Value = 1
                    Fire(Field(View, "TrackBar1"), "OnScroll", EventArgs.Empty)
                    Assert.True(Count(View.Picture1, Black) > Lines * 1.3)
+                   ' At that zoom the view's scroll bars leave the scene where it stands.
+                   Dim Edges = {Field(View, "Sc_L"), Field(View, "Sc_t")}
+                   Scroll(View.HScroll2, View.HScroll2.Value)
+                   Scroll(View.VScroll1, View.VScroll1.Value)
+                   Assert.Equal(Edges, {Field(View, "Sc_L"), Field(View, "Sc_t")})
                    ' A near scale (Text1(1)) twice as long about halves the heights.
                    Dim Height = ky(2, 6)
                    View.Text1(1).Text = "100"
@@ -105,17 +110,21 @@ Public Class Form2Tests
     Public Sub PlaysBackToTheEndInTheLoopAndByTheTimer(ByVal Name As String)
         Ui.Run(Sub()
                    Dim View = Open(Name)
-                   View.Text5.Text = "3"
+                   View.Text5.Text = "3.0"
                    Fire(View.Image0, "OnClick", EventArgs.Empty)
                    Assert.Equal(12, View.HScroll1.Value)
                    Assert.True(View.Image0.Visible)
                    Assert.Equal("1.20", View.Label2.Text)
-                   ' With a wait, Timer1 plays; Image2 stops it.
+                   ' With a wait, Timer1 plays; Image2 stops it. The wait may be cleared and may
+                   ' have a fraction.
                    Scroll(View.HScroll1, 0)
-                   View.Text6.Text = "100"
+                   View.Text6.Text = ""
+                   View.Text6.Text = "0.5"
                    Fire(View.Image0, "OnClick", EventArgs.Empty)
+                   Assert.Equal(5, View.Timer1.Interval)
+                   View.Text6.Text = "100"
                    Assert.True(View.Timer1.Enabled And View.Image2.Visible)
-                   Dim Picture = View.Picture1.Image
+                   Dim Picture As Drawing.Image = View.Picture1.Image
                    Fire(View.Timer1, "OnTick", EventArgs.Empty)
                    Assert.Equal(3, View.HScroll1.Value)
                    Assert.Equal({"0.30", ThyDt(3, 0) & "kg"}, {View.Label2.Text, View.Label5.Text})
