@@ -164,15 +164,18 @@ Friend Class Form2
 		Dim pl2 As System.Drawing.Pen
 		Dim pts() As System.Drawing.Point
 		Dim g As System.Drawing.Graphics
+		Dim OldImage As System.Drawing.Image
 		'
 		ReDim kx(LdMax + 1, NodDtDimMax)
 		ReDim ky(LdMax + 1, NodDtDimMax)
 		'
 		On Error Resume Next
 		' Without trails each frame gets a fresh bitmap. With trails the old image is kept and the
-		' new frame is drawn over it.
+		' new frame is drawn over it. The replaced bitmap is released.
 		If Check2.Checked = False Then
+			OldImage = Picture1.Image
 			Picture1.Image = New System.Drawing.Bitmap(Picture1.Width, Picture1.Height)
+			If OldImage IsNot Nothing AndAlso OldImage IsNot Picture1.Image Then OldImage.Dispose()
 		Else
 			Picture1.Refresh()
 		End If
@@ -276,6 +279,11 @@ Friend Class Form2
 			Next
 		End If
 		'
+		g.Dispose()
+		p.Dispose()
+		pL.Dispose()
+		pG.Dispose()
+		pl2.Dispose()
 	End Sub
 	Private Sub HScroll2_Change(ByVal newScrollValue As Integer)
 		PSL = (-50 / Bai + newScrollValue)
@@ -371,7 +379,7 @@ Friend Class Form2
 	'
 	Public Sub ImgCopy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ImgCopy.Click
 		My.Computer.Clipboard.Clear()
-		My.Computer.Clipboard.SetImage(Picture1.Image)
+		My.Computer.Clipboard.SetImage(New System.Drawing.Bitmap(Picture1.Image))
 	End Sub
 	'
 	Private Sub Picture1_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Picture1.MouseDown

@@ -272,7 +272,7 @@ Saisyo:
     End Sub
     Public Sub ImgCopy_Click(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles ImgCopy.Click
         My.Computer.Clipboard.Clear()
-        My.Computer.Clipboard.SetImage(Picture1.Image)
+        My.Computer.Clipboard.SetImage(New System.Drawing.Bitmap(Picture1.Image))
     End Sub
     Private Sub Picture1_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Picture1.MouseDown
         Dim Button As Short = eventArgs.Button \ &H100000
@@ -636,8 +636,11 @@ Saisyo:
         '
         '   枠内を消す
         '
+        ' The replaced bitmap is released.
         If Check2.Checked = False Then
+            Dim OldImage As Image = Picture1.Image
             Picture1.Image = New Bitmap(Picture1.Width, Picture1.Height)
+            If OldImage IsNot Nothing AndAlso OldImage IsNot Picture1.Image Then OldImage.Dispose()
         Else
             Picture1.Refresh()
         End If
@@ -736,6 +739,11 @@ Saisyo:
             Next j
         End If
 
+        g.Dispose()
+        black.Dispose()
+        blue.Dispose()
+        green.Dispose()
+        red.Dispose()
     End Sub
     Private Sub HScroll1_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles HScroll1.Scroll
         ' Reacts only when the drag ends, so the view is not recomputed on every thumb movement.

@@ -129,6 +129,8 @@ Public Class Form2Tests
                    Assert.Equal(3, View.HScroll1.Value)
                    Assert.Equal({"0.30", ThyDt(3, 0) & "kg"}, {View.Label2.Text, View.Label5.Text})
                    Assert.NotSame(Picture, View.Picture1.Image)
+                   ' The frame it replaced is released.
+                   Assert.Throws(Of ArgumentException)(Function() Picture.Width)
                    Fire(View.Image2, "OnClick", EventArgs.Empty)
                    Assert.False(View.Timer1.Enabled)
                    Assert.True(View.Image0.Visible)
@@ -197,6 +199,9 @@ Public Class Form2Tests
                    Clipboard.Clear()
                    View.ImgCopy.PerformClick()
                    Assert.True(Clipboard.ContainsImage())
+                   ' The copy outlasts the frames drawn after it: a paste still reads it.
+                   Scroll(View.HScroll1, 1)
+                   Assert.Null(Record.Exception(Sub() Clipboard.GetImage()))
                End Sub)
     End Sub
 
