@@ -206,7 +206,7 @@ Friend Class Form3
 		Dim CDia As New SaveFileDialog()
 		
 		' Any error in the dialog leaves Text4 unchanged.
-		On Error GoTo Err_Renamed
+		On Error GoTo ErrExit
 		
 		'タイトル
 		CDia.Title = "CSV保存ファイル指定"
@@ -228,7 +228,7 @@ Friend Class Form3
 		End If
 		
 		CDia.Dispose()
-Err_Renamed: 
+ErrExit: 
 	End Sub
 	
 	Private Sub Form3_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

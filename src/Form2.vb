@@ -8,7 +8,6 @@ Friend Class Form2
 	Dim KinBai As Single
 	Dim JoSu As Single
 	Dim SPoint As Short
-	Dim Step_Renamed As Short
 	Dim JoSuH(,) As Single
 	Dim XMax As Single
 	Dim Xmin As Single

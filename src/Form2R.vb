@@ -9,7 +9,7 @@ Friend Class Form2R
 
     Dim DrStop As Int16
     Dim KinSke, KinBai, JoSu As Single
-    Dim SPoint, Step_Renamed As Int16
+    Dim SPoint As Int16
     Dim JoSuH(,) As Single
     Dim XMax, Xmin As Single
     Dim Scl As Int16
@@ -64,7 +64,7 @@ Friend Class Form2R
         ' Starts from the tension at the last step. HiDrow raises it whenever a shown step exceeds
         ' it.
         ProgressBar1.Maximum = ThyDt(HScroll1.Maximum - HScroll1.LargeChange + 1, 0)
-        Step_Renamed = Val(Text5.Text)
+        StepN = Val(Text5.Text)
 
         If ThyNodMax = 0 Then
             Image3(0).Visible = False
@@ -199,8 +199,8 @@ Saisyo:
             Timer1.Enabled = False
 
             Do While True
-                If HScroll1.Value + Step_Renamed <= HScroll1.Maximum - HScroll1.LargeChange + 1 Then
-                    HScroll1.Value = HScroll1.Value + Step_Renamed
+                If HScroll1.Value + StepN <= HScroll1.Maximum - HScroll1.LargeChange + 1 Then
+                    HScroll1.Value = HScroll1.Value + StepN
                     HScroll1_Change(HScroll1.Value)
                     Application.DoEvents()
                 Else
@@ -464,8 +464,8 @@ Saisyo:
         If Val(Text5.Text) < 1 Then
             Text5.Text = 1
         End If
-        Step_Renamed = Val(Text5.Text)
-        HScroll1.SmallChange = Step_Renamed
+        StepN = Val(Text5.Text)
+        HScroll1.SmallChange = StepN
     End Sub
     Private Sub Text6_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text6.TextChanged
         ' The +1 keeps Interval above zero, which Timer requires, when the wait is 0.
@@ -485,8 +485,8 @@ Saisyo:
 
     End Sub
     Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
-        If HScroll1.Value + Step_Renamed <= HScroll1.Maximum - HScroll1.LargeChange + 1 Then
-            HScroll1.Value = HScroll1.Value + Step_Renamed
+        If HScroll1.Value + StepN <= HScroll1.Maximum - HScroll1.LargeChange + 1 Then
+            HScroll1.Value = HScroll1.Value + StepN
             HScroll1_Change(HScroll1.Value)
             Application.DoEvents()
         Else
@@ -786,7 +786,7 @@ Saisyo:
     End Sub
 
 
-    Private Sub _dm_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dm1.Click
+    Private Sub dm1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dm1.Click
 
     End Sub
 

@@ -127,7 +127,7 @@ Module Module1
             Next
         Next
     End Sub
-    Public Sub 次数逆変換sinie2(ByRef Dt(,) As Single, ByVal L As Short, ByVal M As Short, ByRef Indt() As Single)
+    Public Sub 次数逆変換Single2(ByRef Dt(,) As Single, ByVal L As Short, ByVal M As Short, ByRef Indt() As Single)
         Dim M1 As Integer
         Dim i As Short, j As Short
         M1 = 0
