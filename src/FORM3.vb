@@ -54,10 +54,10 @@ Friend Class Form3
         Me.Cursor = Windows.Forms.Cursors.WaitCursor
         ' Lets the "saving" label and the wait cursor paint before the blocking file write starts.
         Application.DoEvents()
-        If Check8.CheckState = 0 Then
+        If Check8.CheckState = System.Windows.Forms.CheckState.Unchecked Then
             FileOpen(2, Text4.Text, OpenMode.Output)
             TT = "時間(s)"
-			If Check1.CheckState = 1 Then
+			If Check1.CheckState = System.Windows.Forms.CheckState.Checked Then
 				For G = 0 To ThyNodMax
 					TT = TT & "," & CStr(ThyNodNo(G)) & "張力(kg)"
 				Next G
@@ -83,7 +83,7 @@ Friend Class Form3
                 ' The time column is rebuilt from the index, so it shows the snapped time rather
                 ' than the typed one.
                 TT = CStr(T * Val(Form1.Text1.Text))
-				If Check1.CheckState = 1 Then
+				If Check1.CheckState = System.Windows.Forms.CheckState.Checked Then
 					For G = 0 To ThyNodMax
 						TT = TT & "," & CStr(ThyDt(T, G))
 					Next G
@@ -146,7 +146,7 @@ Friend Class Form3
             Next FR
             FileOpen(2, FNAME(4), OpenMode.Output)
             TT = "時間(s)"
-			If Check1.CheckState = 1 Then
+			If Check1.CheckState = System.Windows.Forms.CheckState.Checked Then
 				For G = 0 To ThyNodMax
 					TT = TT & "," & CStr(ThyNodNo(G)) & "張力(kg)"
 				Next G
@@ -162,7 +162,7 @@ Friend Class Form3
             U = Val(Text3.Text) / Val(Form1.Text1.Text)
             For T = LT To ET Step U
                 TT = CStr(T * Val(Form1.Text1.Text))
-				If Check1.CheckState = 1 Then
+				If Check1.CheckState = System.Windows.Forms.CheckState.Checked Then
 					For G = 0 To ThyNodMax
 						TT = TT & "," & CStr(ThyDt(T, G))
 					Next G

@@ -188,7 +188,7 @@ Friend Class Form2R
     Private Sub Image0_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Image0.Click
         DrStop = 0
 
-        Image0.BorderStyle = 1
+        Image0.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Image0.Visible = False
         Image2.Visible = True
 Saisyo:
@@ -222,7 +222,7 @@ Saisyo:
         End If
         If DrStop <= 1 Then
             Timer1.Enabled = False
-            Image0.BorderStyle = 0
+            Image0.BorderStyle = System.Windows.Forms.BorderStyle.None
             Image0.Visible = True
             Image2.Visible = False
         ElseIf DrStop = 2 Then
@@ -240,7 +240,7 @@ Saisyo:
         Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim Index As Short = Image1.GetIndex(eventSender)
 
-        Image1(Index).BorderStyle = 1
+        Image1(Index).BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Scl = Index
         Timer2.Enabled = True
     End Sub
@@ -250,13 +250,13 @@ Saisyo:
         Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
         Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim Index As Short = Image1.GetIndex(eventSender)
-        Image1(Index).BorderStyle = 0
+        Image1(Index).BorderStyle = System.Windows.Forms.BorderStyle.None
         Timer2.Enabled = False
     End Sub
     Private Sub Image2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Image2.Click
         DrStop = 1
         Timer1.Enabled = False
-        Image0.BorderStyle = 0
+        Image0.BorderStyle = System.Windows.Forms.BorderStyle.None
         Image0.Visible = True
         Image2.Visible = False
     End Sub
@@ -495,7 +495,7 @@ Saisyo:
                 HScroll1.Value = 0
             Else
                 Timer1.Enabled = False
-                Image0.BorderStyle = 0
+                Image0.BorderStyle = System.Windows.Forms.BorderStyle.None
                 Image0.Visible = True
                 Image2.Visible = False
             End If
