@@ -351,7 +351,7 @@ Saisyo:
                 If BeamDataCnt > 0 Then
                     For hh = 0 To BeamDataCnt - 1
                         If BeamDataName(0, hh) = NodChk(JNo, Kaiten) Then
-                            NodData.Text = NodData.Text & ",Beam" & CStr(BeamDataName(1, hh)) & "=" & CShort(BeamData(HScroll1.Value, hh))
+                            NodData.Text = NodData.Text & ",Beam" & BeamDataName(1, hh) & "=" & BeamData(HScroll1.Value, hh)
                         End If
                     Next
 
